@@ -1,0 +1,2 @@
+Public Class حذف_کتاب
+End Class
