@@ -105,7 +105,7 @@ Public Class لیست_کتابها
     End Sub
 
     Private Sub حذفکتابToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles حذفکتابToolStripMenuItem.Click
-        Button2_Click(sender, e)
+        Button1_Click(sender, e)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -163,7 +163,7 @@ Public Class لیست_کتابها
         On Error GoTo 11
 
         If books.FocusedItem.Text <> "" Then
-
+            del(books.FocusedItem.Text)
         Else
             MsgBox("لطفا کتابی را انتخاب کنید")
         End If
