@@ -59,6 +59,16 @@ Public Class BookListTests
         Return list.Items.Cast(Of ListViewItem)().Select(Function(item) item.Text).ToArray()
     End Function
 
+    ' A book's title and the texts that Run wrote in its field files, in column order, summary last.
+    Private Shared Function Book(ByVal title As String) As String()
+        Return {title}.Concat(Fields.Select(Function(field) field & " " & title)).ToArray()
+    End Function
+
+    ' The eight fields that the details and delete forms show.
+    Private Shared Function Shown(ByVal form As مدیریت_کتابخانه.اطلاعات_کتاب) As String()
+        Return {form.TextBox1, form.TextBox2, form.TextBox3, form.TextBox4, form.TextBox5, form.TextBox6, form.TextBox7, form.TextBox8}.Select(Function(box) box.Text).ToArray()
+    End Function
+
     <Fact>
     Public Sub StartOpensTheListAndClosingItShowsTheMainPageAgain()
         Run("A", {"A"},
@@ -81,7 +91,7 @@ Public Class BookListTests
                 App.Forms.لیست_کتابها.Show()
                 Dim books = App.Forms.لیست_کتابها.books
                 Assert.Equal({"A", "B"}, Titles(books))
-                Assert.Equal({"B", "nevisande B", "nasher B", "sal B", "tirazh B", "mozo B", "jeld B"},
+                Assert.Equal(Book("B").Take(7),
                              books.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray())
             End Sub)
     End Sub
@@ -120,11 +130,42 @@ Public Class BookListTests
                 Dim details = App.Forms.اطلاعات_کتاب
                 Assert.True(details.Visible)
                 Assert.False(list.Visible)
-                Assert.Equal({"B", "nevisande B", "nasher B", "sal B", "tirazh B", "mozo B", "jeld B", "kholase B"},
-                             {details.TextBox1.Text, details.TextBox2.Text, details.TextBox3.Text, details.TextBox4.Text,
-                              details.TextBox5.Text, details.TextBox6.Text, details.TextBox7.Text, details.TextBox8.Text})
+                Assert.Equal(Book("B"), Shown(details))
                 details.Close()
                 Assert.True(list.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteWithNoRowChosenAsksForOne()
+        ' Under Mono the list focuses its first row as it gets the focus, so only an empty list has none.
+        Run("", {},
+            Sub()
+                Dim list = App.Forms.لیست_کتابها
+                list.Show()
+                Assert.Equal("لطفا کتابی را انتخاب کنید", Message(AddressOf list.Button1.PerformClick))
+                Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is مدیریت_کتابخانه.حذف_کتاب)
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub DeleteRemovesTheFolderAndOnlyThatTitle(ByVal throughMenu As Boolean)
+        Run("A,AB,B", {"A", "AB", "B"},
+            Sub()
+                Dim list = App.Forms.لیست_کتابها
+                list.Show()
+                list.books.Items(0).Focused = True
+                If throughMenu Then list.حذفکتابToolStripMenuItem.PerformClick() Else list.Button1.PerformClick()
+                Dim delete = App.Forms.حذف_کتاب
+                Assert.False(list.Visible)
+                Assert.Equal(Book("A"), Shown(delete))
+                delete.Button1.PerformClick()
+                Assert.False(Directory.Exists(Path.Combine("C:", "listbooks", "A")))
+                Assert.Equal(",AB,B", File.ReadAllText(Path.Combine("C:", "namebook", "list.txt")))
+                Assert.True(list.Visible)
+                Assert.Equal({"AB", "B"}, Titles(list.books))
             End Sub)
     End Sub
 End Class
