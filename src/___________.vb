@@ -11,6 +11,8 @@ Public Class لیست_کتابها
             اطلاعات_کتاب.Show()
             Dim temp As Object
             temp = "C:\listbooks\" & books.FocusedItem.Text & "\"
+            ' A field file that fails to read leaves its box blank.
+            On Error Resume Next
 
             With اطلاعات_کتاب
 
@@ -81,16 +83,17 @@ Public Class لیست_کتابها
             End If
 
             ' Each book has its own folder named after its title, with one text file per field.
-            ' The order of these Adds must match the column order: author, publisher, year, print
-            ' run, subject, volume.
+            ' Six blank columns are added first and each file fills its own: author, publisher, year,
+            ' print run, subject, volume. A file that fails to read leaves only its column blank.
             For j = 0 To books.Items.Count - 1
                 temp = "C:\listbooks\" & books.Items(j).Text & "\"
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "nevisande.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "nasher.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "sal.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "tirazh.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "mozo.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "jeld.txt"))
+                books.Items(j).SubItems.AddRange({"", "", "", "", "", ""})
+                books.Items(j).SubItems(1).Text = My.Computer.FileSystem.ReadAllText(temp & "nevisande.txt")
+                books.Items(j).SubItems(2).Text = My.Computer.FileSystem.ReadAllText(temp & "nasher.txt")
+                books.Items(j).SubItems(3).Text = My.Computer.FileSystem.ReadAllText(temp & "sal.txt")
+                books.Items(j).SubItems(4).Text = My.Computer.FileSystem.ReadAllText(temp & "tirazh.txt")
+                books.Items(j).SubItems(5).Text = My.Computer.FileSystem.ReadAllText(temp & "mozo.txt")
+                books.Items(j).SubItems(6).Text = My.Computer.FileSystem.ReadAllText(temp & "jeld.txt")
             Next
         End If
 
@@ -142,12 +145,13 @@ Public Class لیست_کتابها
 
             For j = 0 To books.Items.Count - 1
                 temp = "C:\listbooks\" & books.Items(j).Text & "\"
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "nevisande.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "nasher.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "sal.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "tirazh.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "mozo.txt"))
-                books.Items(j).SubItems.Add(My.Computer.FileSystem.ReadAllText(temp & "jeld.txt"))
+                books.Items(j).SubItems.AddRange({"", "", "", "", "", ""})
+                books.Items(j).SubItems(1).Text = My.Computer.FileSystem.ReadAllText(temp & "nevisande.txt")
+                books.Items(j).SubItems(2).Text = My.Computer.FileSystem.ReadAllText(temp & "nasher.txt")
+                books.Items(j).SubItems(3).Text = My.Computer.FileSystem.ReadAllText(temp & "sal.txt")
+                books.Items(j).SubItems(4).Text = My.Computer.FileSystem.ReadAllText(temp & "tirazh.txt")
+                books.Items(j).SubItems(5).Text = My.Computer.FileSystem.ReadAllText(temp & "mozo.txt")
+                books.Items(j).SubItems(6).Text = My.Computer.FileSystem.ReadAllText(temp & "jeld.txt")
             Next
         End If
 

@@ -125,12 +125,16 @@ Public Class BookListTests
             Sub()
                 Dim list = App.Forms.لیست_کتابها
                 list.Show()
+                ' A missing field file leaves its box blank.
+                File.Delete(Path.Combine("C:", "listbooks", "B", "nasher.txt"))
+                Dim expected = Book("B")
+                expected(2) = ""
                 list.books.Items(1).Focused = True
                 GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list.books, {EventArgs.Empty})
                 Dim details = App.Forms.اطلاعات_کتاب
                 Assert.True(details.Visible)
                 Assert.False(list.Visible)
-                Assert.Equal(Book("B"), Shown(details))
+                Assert.Equal(expected, Shown(details))
                 details.Close()
                 Assert.True(list.Visible)
             End Sub)
