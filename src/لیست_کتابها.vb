@@ -1,6 +1,6 @@
 Public Class لیست_کتابها
     Dim j, i, t As Int32
-    Dim b, nm As String
+    Dim title, nm As String
     Private Sub لیست_کتابها_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         صفحه_اصلی.Show()
 
@@ -64,22 +64,22 @@ Public Class لیست_کتابها
         Dim c, temp As Object
         If Label1.Text <> "" Then
             ' list.txt holds book names separated by commas. Every character except a comma goes
-            ' into b, and each comma closes one name.
+            ' into title, and each comma closes one name.
             For i = 1 To Len(Label1.Text)
                 c = Mid(Label1.Text, i, 1)
                 If c <> "," And c <> "" Then
-                    b = b + c
+                    title = title + c
                 Else
                     If c = "," Then
-                        books.Items.Add(b)
-                        b = ""
+                        books.Items.Add(title)
+                        title = ""
                     End If
                 End If
             Next
-            ' The last name needs no trailing comma, so whatever is left in b after the loop is
+            ' The last name needs no trailing comma, so whatever is left in title after the loop is
             ' added as well.
-            If b <> "" Then
-                books.Items.Add(b)
+            If title <> "" Then
+                books.Items.Add(title)
             End If
 
             ' Each book has its own folder named after its title, with one text file per field.
@@ -122,25 +122,25 @@ Public Class لیست_کتابها
     End Sub
     Private Sub refresh1()
         On Error Resume Next
-        ' b is a class field and keeps the leftover text of an earlier parse, so it is cleared
+        ' title is a class field and keeps the leftover text of an earlier parse, so it is cleared
         ' before the names are read again.
-        b = ""
+        title = ""
         Label1.Text = My.Computer.FileSystem.ReadAllText("C:\namebook\list.txt")
         Dim c, temp As Object
         If Label1.Text <> "" Then
             For i = 1 To Len(Label1.Text)
                 c = Mid(Label1.Text, i, 1)
                 If c <> "," And c <> "" Then
-                    b = b + c
+                    title = title + c
                 Else
                     If c = "," Then
-                        books.Items.Add(b)
-                        b = ""
+                        books.Items.Add(title)
+                        title = ""
                     End If
                 End If
             Next
-            If b <> "" Then
-                books.Items.Add(b)
+            If title <> "" Then
+                books.Items.Add(title)
             End If
 
             For j = 0 To books.Items.Count - 1
